@@ -1,0 +1,26 @@
+Namespace My.Resources
+
+    ''' <summary>
+    ''' The project's resources from My Project\Resources.resx.
+    ''' </summary>
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If resourceMan Is Nothing Then
+                    resourceMan = New Global.System.Resources.ResourceManager("Blocker_Web.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property blockerweb_logo() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("blockerweb_logo"), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+    End Module
+End Namespace
