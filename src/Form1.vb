@@ -487,12 +487,12 @@ Public Class Form1
         ' Read current hosts file
         Dim lines As List(Of String) = File.ReadAllLines(hostFile).ToList()
 
-        ' Ensure entries exist (in case they were removed)
+        ' Ensure entries exist (in case they were removed); an entry already paused is present
 
-        If Not lines.Any(Function(line) line.Trim() = ipEntry) Then
+        If Not lines.Any(Function(line) line.Trim() = ipEntry OrElse line.Trim() = "#bw" & ipEntry) Then
             lines.Add(ipEntry)
         End If
-        If Not lines.Any(Function(line) line.Trim() = wwwEntry) Then
+        If Not lines.Any(Function(line) line.Trim() = wwwEntry OrElse line.Trim() = "#bw" & wwwEntry) Then
             lines.Add(wwwEntry)
         End If
 
