@@ -53,6 +53,15 @@ Module Harness
         Return captions
     End Function
 
+    ' Pumps the messages of the test's forms until the condition holds, ten seconds at most.
+    Sub WaitFor(condition As Func(Of Boolean))
+        Dim waited = Stopwatch.StartNew()
+        Do Until condition() OrElse waited.Elapsed.TotalSeconds > 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
     ' Raises a control's event as a user's action does, through its protected On... method.
     Sub Raise(target As Control, method As String, e As EventArgs)
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})

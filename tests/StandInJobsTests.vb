@@ -17,7 +17,12 @@ Public Class StandInJobsTests
         form.Stats_Panel_Blocking_CheckBox.Checked = False
         Assert.Equal(paused, File.ReadAllLines(Hosts))
         Assert.Equal("0", form.Stats_Panel_NumberUrls_Blocked_Label.Text)
-        Assert.Equal({"/flushdns", "/flushdns", "/flushdns"}, File.ReadAllLines("ipconfig.log"))
+
+        ' Without the hosts file the count stays as it was, and DNS is flushed all the same.
+        File.Delete(Hosts)
+        form.Stats_Panel_Blocking_CheckBox.Checked = True
+        Assert.Equal("0", form.Stats_Panel_NumberUrls_Blocked_Label.Text)
+        Assert.Equal(Enumerable.Repeat("/flushdns", 4), File.ReadAllLines("ipconfig.log"))
     End Sub
 
     <Fact>
@@ -49,10 +54,7 @@ Public Class StandInJobsTests
         Dim form = Start()
         Raise(form.Send_Feedback_Label, "OnClick", EventArgs.Empty)
         Raise(form.Check_For_Updates_Label, "OnClick", EventArgs.Empty)
-        Dim waited = Stopwatch.StartNew()
-        Do Until File.Exists("explorer.log") AndAlso File.ReadAllLines("explorer.log").Length = 2 OrElse waited.Elapsed.TotalSeconds > 10
-            Threading.Thread.Sleep(50)
-        Loop
+        WaitFor(Function() File.Exists("explorer.log") AndAlso File.ReadAllLines("explorer.log").Length = 2)
         Assert.Equal({"https://product.example/", "https://product.example/"}, File.ReadAllLines("explorer.log"))
     End Sub
 

@@ -10,10 +10,7 @@ Public Class WindowTests
         Using client As New Net.WebClient With {.Proxy = Nothing}
             Assert.Contains("Blocked by Blocker Web!", client.DownloadString("http://127.0.0.1/any/page"))
         End Using
-        Dim waited = Stopwatch.StartNew()
-        Do Until form.Stats_Panel_Blocked_Attempts_Label.Text = "1" OrElse waited.Elapsed.TotalSeconds > 10
-            Application.DoEvents()
-        Loop
+        WaitFor(Function() form.Stats_Panel_Blocked_Attempts_Label.Text = "1")
         Assert.Equal("1", form.Stats_Panel_Blocked_Attempts_Label.Text)
 
         ' The first server still holds port 80.
@@ -56,10 +53,7 @@ Public Class WindowTests
         Next
 
         Raise(form.Main_Title_Bar_Panel_Minimize_Label, "OnClick", EventArgs.Empty)
-        Dim waited = Stopwatch.StartNew()
-        Do Until form.WindowState = FormWindowState.Minimized OrElse waited.Elapsed.TotalSeconds > 5
-            Application.DoEvents()
-        Loop
+        WaitFor(Function() form.WindowState = FormWindowState.Minimized)
         Assert.Equal(FormWindowState.Minimized, form.WindowState)
     End Sub
 
