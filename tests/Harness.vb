@@ -6,7 +6,7 @@
 ''' </summary>
 Module Harness
 
-    Public Const Hosts As String = "C:\Windows\System32\drivers\etc\hosts"
+    Public ReadOnly Hosts As String = globalvariables.HostsFile
 
     Sub New()
         Dim folder = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
