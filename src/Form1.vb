@@ -349,13 +349,17 @@ Public Class Form1
 
     Private Sub Blocked_Urls_DataGridView_Remove_Button_Click(sender As Object, e As EventArgs) Handles Blocked_Urls_DataGridView_Remove_Button.Click
         ' Each removed row has both its active and paused hosts lines deleted, whatever the
-        ' Blocking state.
+        ' Blocking state. A row whose lines can't be deleted stays.
         For Each row As DataGridViewRow In Blocked_Urls_DataGridView.SelectedRows
             If Not row.IsNewRow AndAlso row.Cells(0).Value IsNot Nothing Then
                 Dim domain As String = row.Cells(0).Value.ToString().Trim()
                 If domain <> "" Then
-                    RemoveSingleWebsiteFromHosts(domain)
-                    Blocked_Urls_DataGridView.Rows.Remove(row)
+                    Try
+                        RemoveSingleWebsiteFromHosts(domain)
+                        Blocked_Urls_DataGridView.Rows.Remove(row)
+                    Catch ex As Exception
+                        Limited_Mode_Enabled_Label.Visible = True
+                    End Try
                 End If
             End If
         Next
@@ -403,7 +407,11 @@ Public Class Form1
 
         ' If blocking is active, block new website as its added to the grid
         If Stats_Panel_Blocking_CheckBox.Checked = True Then
-            BlockAllWebsitesInGrid()
+            Try
+                BlockAllWebsitesInGrid()
+            Catch ex As Exception
+                Limited_Mode_Enabled_Label.Visible = True
+            End Try
         End If
 
         If Stats_Panel_Blocking_CheckBox.Checked = False Then
@@ -610,12 +618,13 @@ Public Class Form1
                 If parts.Length >= 2 Then
                     Dim domain As String = parts(1)
 
-                    ' Skip localhost and duplicates
+                    ' Skip localhost and duplicates, and the www. line that is written beside a
+                    ' site's own line
                     If Not domain.Equals("localhost", StringComparison.OrdinalIgnoreCase) Then
                         Dim alreadyExists As Boolean = False
 
                         For Each row As DataGridViewRow In Blocked_Urls_DataGridView.Rows
-                            If Not row.IsNewRow AndAlso row.Cells(0).Value IsNot Nothing AndAlso row.Cells(0).Value.ToString().Equals(domain, StringComparison.OrdinalIgnoreCase) Then
+                            If Not row.IsNewRow AndAlso row.Cells(0).Value IsNot Nothing AndAlso (row.Cells(0).Value.ToString().Equals(domain, StringComparison.OrdinalIgnoreCase) OrElse ("www." & row.Cells(0).Value.ToString()).Equals(domain, StringComparison.OrdinalIgnoreCase)) Then
                                 alreadyExists = True
                                 Exit For
                             End If
@@ -699,8 +708,13 @@ Public Class Form1
         psi.Verb = "runas" ' Triggers UAC prompt
         psi.WindowStyle = ProcessWindowStyle.Hidden
 
-        ' The "runas" verb raises a UAC prompt. If the prompt is declined, Process.Start throws.
-        Process.Start(psi).WaitForExit()
+        ' The "runas" verb raises a UAC prompt. If the prompt is declined, Process.Start throws,
+        ' and the rule and the page stay as they were.
+        Try
+            Process.Start(psi).WaitForExit()
+        Catch ex As Exception
+            Exit Sub
+        End Try
 
         MessageBox.Show("All web traffic is now blocked by firewall rule.", "Firewall")
 
@@ -720,7 +734,11 @@ Public Class Form1
         psi.Verb = "runas"
         psi.WindowStyle = ProcessWindowStyle.Hidden
 
-        Process.Start(psi).WaitForExit()
+        Try
+            Process.Start(psi).WaitForExit()
+        Catch ex As Exception
+            Exit Sub
+        End Try
 
         MessageBox.Show("Firewall rule removed. Web traffic is allowed.", "Firewall")
 

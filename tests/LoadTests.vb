@@ -2,7 +2,7 @@ Public Class LoadTests
 
     <Fact>
     Sub StartShowsTheMainWindowWithTheHostsSitesAndBacksUpTheHostsFileOnce()
-        NewFolder("# 127.0.0.1 commented.com" & vbLf & "127.0.0.1 localhost" & vbLf & "127.0.0.1 a.com" & vbLf & "#bw127.0.0.1 b.org" & vbLf & "127.0.0.1  A.com")
+        NewFolder("# 127.0.0.1 commented.com" & vbLf & "127.0.0.1 localhost" & vbLf & "127.0.0.1 a.com" & vbLf & "#bw127.0.0.1 b.org" & vbLf & "#bw127.0.0.1 www.b.org" & vbLf & "127.0.0.1  A.com" & vbLf & "127.0.0.1 www.a.com")
         Dim original = File.ReadAllText(Hosts)
         Dim form = Start()
 

@@ -28,6 +28,14 @@ Public Class SitesTests
         Assert.True(form.Add_URL_Panel.Visible)
         Raise(form.Add_URL_Panel_Close_Label, "OnClick", EventArgs.Empty)
         Assert.False(form.Add_URL_Panel.Visible)
+
+        ' A hosts file that can't be written: the row is added and the limited mode label tells why.
+        form.Stats_Panel_Blocking_CheckBox.Checked = True
+        Using locked As New FileStream(Hosts, FileMode.Open, FileAccess.Read, FileShare.Read)
+            Add(form, "third.net", "Other")
+        End Using
+        Assert.Equal(3, form.Blocked_Urls_DataGridView.Rows.Count)
+        Assert.True(form.Limited_Mode_Enabled_Label.Visible)
     End Sub
 
     <Fact>
@@ -55,6 +63,14 @@ Public Class SitesTests
 
         Assert.Equal({"b.org"}, Urls(form))
         Assert.Equal({"# keep", "127.0.0.1 b.org", "127.0.0.1 www.b.org"}, File.ReadAllLines(Hosts))
+
+        ' A row whose lines can't be deleted stays, and the limited mode label tells why.
+        form.Blocked_Urls_DataGridView.Rows(0).Selected = True
+        Using locked As New FileStream(Hosts, FileMode.Open, FileAccess.Read, FileShare.Read)
+            form.Blocked_Urls_DataGridView_Remove_Button.PerformClick()
+        End Using
+        Assert.Equal({"b.org"}, Urls(form))
+        Assert.True(form.Limited_Mode_Enabled_Label.Visible)
     End Sub
 
     <Fact>

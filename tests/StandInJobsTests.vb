@@ -31,6 +31,19 @@ Public Class StandInJobsTests
         Dim form = Start()
         form.Sidebar_Panel_Settings_Button.PerformClick()
         Assert.False(form.Settings_Tab_Firewall_Block_Info_Panel.Visible)
+
+        ' netsh that can't be started, as when the elevation prompt is declined: nothing changes.
+        Dim searchPath = Environment.GetEnvironmentVariable("PATH")
+        Try
+            Environment.SetEnvironmentVariable("PATH", "")
+            Assert.Empty(Answered(AddressOf form.Settings_Tab_Block_All_Internet_Button.PerformClick))
+            Assert.Empty(Answered(AddressOf form.Settings_Tab_Unblock_All_Internet_Button.PerformClick))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", searchPath)
+        End Try
+        Assert.False(form.Settings_Tab_Firewall_Block_Info_Panel.Visible)
+        Assert.True(form.Settings_Tab_Block_All_Internet_Button.Enabled)
+
         Assert.Equal({"Firewall"}, Answered(AddressOf form.Settings_Tab_Block_All_Internet_Button.PerformClick))
         Assert.True(form.Settings_Tab_Firewall_Block_Info_Panel.Visible)
         Assert.False(form.Settings_Tab_Block_All_Internet_Button.Enabled)
