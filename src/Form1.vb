@@ -56,11 +56,7 @@ Public Class Form1
                 If line.Contains("newversion=") Then
                     ' Extract the value after "newVersion="
                     Dim newversion As String = line.Replace("newversion=", "").Trim()
-                    Dim IntnewVersion As String = newversion.Replace(".", "").Trim()
-
-                    Dim noDotCurrentVersion As String = currentVersionNumber.Replace(".", "").Trim()
-
-                    If CInt(IntnewVersion) > CDbl(noDotCurrentVersion) Then
+                    If New Version(newversion) > New Version(currentVersionNumber) Then
                         Check_For_Updates_Label.Text = "New Update Available"
                         Check_For_Updates_Label.ForeColor = Color.FromArgb(67, 255, 65) '#43ff41
                     End If
@@ -576,9 +572,13 @@ Public Class Form1
                              Dim buffer = Encoding.UTF8.GetBytes("<html><head><title>Blocked</title></head><body style='font-family:sans-serif;text-align:center;padding-top:50px;'><h1>Blocked by Blocker Web!</h1><p>This website has been blocked on this computer.</p></body></html>")
                              ' The length is set before the body is written, as HttpListener
                              ' requires.
-                             response.ContentLength64 = buffer.Length
-                             response.OutputStream.Write(buffer, 0, buffer.Length)
-                             response.OutputStream.Close()
+                             ' A browser that closes the connection first fails only its own answer.
+                             Try
+                                 response.ContentLength64 = buffer.Length
+                                 response.OutputStream.Write(buffer, 0, buffer.Length)
+                                 response.OutputStream.Close()
+                             Catch ex As Exception
+                             End Try
                              ' Controls belong to the UI thread, so the counter update is
                              ' marshalled through Invoke.
                              Me.Invoke(New MethodInvoker(Sub() Stats_Panel_Blocked_Attempts_Label.Text = Stats_Panel_Blocked_Attempts_Label.Text + 1))
@@ -653,7 +653,7 @@ Public Class Form1
     ' If checked, add each website to the hosts file by running the block function
 
     Private Sub Stats_Panel_Blocking_CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles Stats_Panel_Blocking_CheckBox.CheckedChanged
-        ' Hosts errors are swallowed here, leaving the count label unchanged.
+        ' A hosts error shows the limited mode label and leaves the count label unchanged.
         Try
             If Stats_Panel_Blocking_CheckBox.Checked = True Then
                 BlockAllWebsitesInGrid()
@@ -677,6 +677,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
+            Limited_Mode_Enabled_Label.Visible = True
         End Try
 
         ' A separate Try, so the flush runs even when the hosts edit failed. Without it, cached
