@@ -429,14 +429,11 @@ Public Class Form1
     End Sub
 
     Private Sub BlockSingleWebsite(url As String)
-        ' The same path is written out in all hosts methods, while the backup uses
-        ' globalvariables.HostsFile; keep them in step.
-        Dim hostFile As String = "C:\Windows\System32\drivers\etc\hosts"
         Dim ipEntry As String = "127.0.0.1 " & url
         Dim wwwEntry As String = "127.0.0.1 www." & url.Replace("www.", "")
 
         ' Read current hosts file
-        Dim lines As List(Of String) = File.ReadAllLines(hostFile).ToList()
+        Dim lines As List(Of String) = File.ReadAllLines(globalvariables.HostsFile).ToList()
 
         ' First replace any "#bw" hidden entries with real ones
 
@@ -462,7 +459,7 @@ Public Class Form1
 
 
         ' Write updated file
-        File.WriteAllLines(hostFile, lines)
+        File.WriteAllLines(globalvariables.HostsFile, lines)
     End Sub
 
 
@@ -484,12 +481,11 @@ Public Class Form1
     ''' grid domain ends up with a paused line.
     ''' </summary>
     Private Sub UnblockSingleWebsite(url As String)
-        Dim hostFile As String = "C:\Windows\System32\drivers\etc\hosts"
         Dim ipEntry As String = "127.0.0.1 " & url
         Dim wwwEntry As String = "127.0.0.1 www." & url.Replace("www.", "")
 
         ' Read current hosts file
-        Dim lines As List(Of String) = File.ReadAllLines(hostFile).ToList()
+        Dim lines As List(Of String) = File.ReadAllLines(globalvariables.HostsFile).ToList()
 
         ' Ensure entries exist (in case they were removed); an entry already paused is present
 
@@ -513,7 +509,7 @@ Public Class Form1
 
         ' Try to write updated file
         Try
-            File.WriteAllLines(hostFile, lines)
+            File.WriteAllLines(globalvariables.HostsFile, lines)
         Catch ex As Exception
             Limited_Mode_Enabled_Label.Visible = True
         End Try
@@ -535,12 +531,11 @@ Public Class Form1
     ''' lines, including other addresses for the same name, are kept in their original order.
     ''' </summary>
     Private Sub RemoveSingleWebsiteFromHosts(url As String)
-        Dim hostFile As String = "C:\Windows\System32\drivers\etc\hosts"
         Dim ipEntry As String = "127.0.0.1 " & url
         Dim wwwEntry As String = "127.0.0.1 www." & url.Replace("www.", "")
 
         ' Read current hosts file
-        Dim lines As List(Of String) = File.ReadAllLines(hostFile).ToList()
+        Dim lines As List(Of String) = File.ReadAllLines(globalvariables.HostsFile).ToList()
 
 
         ' Remove both visible and hidden versions of the entries
@@ -553,7 +548,7 @@ Public Class Form1
                             End Function).ToList()
 
         ' Save updated hosts file
-        File.WriteAllLines(hostFile, lines)
+        File.WriteAllLines(globalvariables.HostsFile, lines)
     End Sub
 
 
@@ -597,14 +592,12 @@ Public Class Form1
     ''' file".
     ''' </summary>
     Private Sub LoadBlockedHostsToGrid()
-        Dim hostsPath As String = "C:\Windows\System32\drivers\etc\hosts"
-
-        If Not File.Exists(hostsPath) Then
+        If Not File.Exists(globalvariables.HostsFile) Then
             MessageBox.Show("Hosts file not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
 
-        Dim lines As String() = File.ReadAllLines(hostsPath)
+        Dim lines As String() = File.ReadAllLines(globalvariables.HostsFile)
 
         Blocked_Urls_DataGridView.Rows.Clear()
 

@@ -1,6 +1,6 @@
 Module globalvariables
 
-    ' The hosts file's path, the same one that the hosts methods of Form1 write out.
+    ' The hosts file's path.
     Public HostsFile As String = "C:\Windows\System32\drivers\etc\hosts"
 
     ' Set by the update check in Form1_Load: "True" when the version file was read, else "False".
