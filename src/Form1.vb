@@ -49,12 +49,12 @@ Public Class Form1
             ' Split the content into lines
             Dim lines As String() = content.Split(Environment.NewLine)
 
-            ' Loop through each line and look for the "newVersion=" line
+            ' Loop through each line and look for the "newversion=" line
             For Each line As String In lines
                 ' The match is case-sensitive, so the remote file must use lowercase
                 ' "newversion=".
                 If line.Contains("newversion=") Then
-                    ' Extract the value after "newVersion="
+                    ' Extract the value after "newversion="
                     Dim newversion As String = line.Replace("newversion=", "").Trim()
                     If New Version(newversion) > New Version(currentVersionNumber) Then
                         Check_For_Updates_Label.Text = "New Update Available"
@@ -105,7 +105,7 @@ Public Class Form1
         Main_TabControl.ItemSize = New Size(0, 1)
         Main_TabControl.SizeMode = TabSizeMode.Fixed
 
-        ' Now do the Migrated DataGridView formatting for each gridview
+        ' DataGridView formatting for each gridview
         ' Blocked Urls
 
         With Blocked_Urls_DataGridView
